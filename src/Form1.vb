@@ -173,11 +173,19 @@ Public Class Form1
     End Sub
 
     Private Sub SaveSettings()
-
+        WriteToFile(strProgramDataFolder & "\Settings.txt", False, Join({txtDomainName_EarningsGenerator.Text, txtEmailAddress_EarningsGenerator.Text, txtDomainName_PrivacyGenerator.Text, txtEmailAddress_PrivacyGenerator.Text, txtDomainName_TermsGenerator.Text, txtEmailAddress_TermsGenerator.Text}, vbNewLine), True)
     End Sub
 
     Private Sub RestoreSettings()
-
+        ' On the first start there is no settings file yet, so the fields stay empty.
+        If Not File.Exists(strProgramDataFolder & "\Settings.txt") Then Exit Sub
+        Dim strSettings() As String = File.ReadAllLines(strProgramDataFolder & "\Settings.txt")
+        txtDomainName_EarningsGenerator.Text = strSettings(0)
+        txtEmailAddress_EarningsGenerator.Text = strSettings(1)
+        txtDomainName_PrivacyGenerator.Text = strSettings(2)
+        txtEmailAddress_PrivacyGenerator.Text = strSettings(3)
+        txtDomainName_TermsGenerator.Text = strSettings(4)
+        txtEmailAddress_TermsGenerator.Text = strSettings(5)
     End Sub
 
     Private Sub btnCalculate_Click(sender As Object, e As EventArgs) Handles btnGenerate_EarningsGenerator.Click
