@@ -3,7 +3,6 @@ Module modMain
     Public strProgramDataFolder As String
 
     Sub Main()
-        Application.EnableVisualStyles()
         Application.Run(New Form1)
     End Sub
 
