@@ -113,7 +113,8 @@ Public Class Form1
 
             pnlMain.Top = 30
             pnlMain.Left = 0
-            Me.Width = pnlMain.Width
+            ' The borders are added so that the client area holds the whole panel.
+            Me.Width = pnlMain.Width + Me.Width - Me.ClientSize.Width
             ' The panel is 510 high, so the form becomes 578. The extra 68 covers the title bar,
             ' borders and the menu strip above the panel's top of 30.
             Me.Height = pnlMain.Height + 68

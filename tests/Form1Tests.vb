@@ -161,6 +161,7 @@ Public Class Form1Tests
         Dim content = ads.Where(Function(p) p.Visible).Aggregate(frm.pnlMain.Bounds, Function(r, p) Rectangle.Union(r, p.Bounds))
         Assert.That(content.Left, [Is].AtMost(15))
         Assert.That(frm.Width - content.Right, [Is].InRange(0, 40))
+        Assert.That(content.Right, [Is].AtMost(frm.ClientSize.Width), "clipped at the right")
         Assert.That(frm.ClientSize.Height - content.Bottom, [Is].InRange(0, 60))
     End Sub
 
