@@ -189,7 +189,7 @@ Public Class Form1
         txtEmailAddress_TermsGenerator.Text = strSettings(5)
     End Sub
 
-    Private Sub btnCalculate_Click(sender As Object, e As EventArgs) Handles btnGenerate_EarningsGenerator.Click
+    Private Sub btnGenerate_EarningsGenerator_Click(sender As Object, e As EventArgs) Handles btnGenerate_EarningsGenerator.Click
         ' Whitespace-only input is rejected, but the untrimmed text is what gets inserted.
         If txtTodaysDate_EarningsGenerator.Text.Trim = "" Then
             MsgBox("Please enter the date and try again.")
@@ -278,7 +278,7 @@ Public Class Form1
         Process.Start(strProgramDataFolder & "\Example.txt")
     End Sub
 
-    Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave_EarningsGenerator.Click
+    Private Sub btnSave_EarningsGenerator_Click(sender As Object, e As EventArgs) Handles btnSave_EarningsGenerator.Click
         ' A generated result is never only whitespace because generation trims it, so an empty
         ' check is enough.
         If txtResult_EarningsGenerator.Text = "" Then
